@@ -7,9 +7,9 @@ Public Class formEditCMD
     End Sub
 
     Private Sub btnCMDOK_Click(sender As Object, e As EventArgs) Handles btnCMDOK.Click
-        ' TextBox lines end in CrLf; the send buffer gets bare Cr, so "A"+CrLf+"B" becomes
-        ' "A"+Cr+"B".
-        Form1.sCOMSENDBUF = tbxCMDStrCheck.Text.Replace(vbCrLf, vbCr)
+        ' TextBox lines end in CrLf (typed ones in Lf under Mono); the send buffer gets bare Cr,
+        ' so "A"+CrLf+"B" becomes "A"+Cr+"B".
+        Form1.sCOMSENDBUF = tbxCMDStrCheck.Text.Replace(vbCrLf, vbCr).Replace(vbLf, vbCr)
         Me.Hide()
         Form1.Show()
 
