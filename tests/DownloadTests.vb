@@ -1,5 +1,3 @@
-Imports ECAT_2611_Configurator.My
-
 Public Class DownloadTests
     ' Runs the job on the program's own forms, with the device stand-in on a pty; returns what it received.
     Private Shared Function Download(pressOK As Boolean) As String
